@@ -1,0 +1,52 @@
+Partial Class FormEdit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pBox63 As PictureBox
+    Friend WithEvents pBox66 As PictureBox
+    Friend WithEvents pBox64 As PictureBox
+    Friend WithEvents pBox53 As PictureBox
+    Friend WithEvents pBox65 As PictureBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents pBox47 As PictureBox
+    Friend WithEvents pBox45 As PictureBox
+    Friend WithEvents pBox43 As PictureBox
+    Friend WithEvents pBox40 As PictureBox
+    Friend WithEvents pBox38 As PictureBox
+    Friend WithEvents pBox35 As PictureBox
+    Friend WithEvents pBox2 As PictureBox
+    Friend WithEvents pBox4 As PictureBox
+    Friend WithEvents pBox33 As PictureBox
+    Friend WithEvents pBox7 As PictureBox
+    Friend WithEvents pBox31 As PictureBox
+    Friend WithEvents pBox9 As PictureBox
+    Friend WithEvents pBox19 As PictureBox
+    Friend WithEvents pBox11 As PictureBox
+    Friend WithEvents pBox28 As PictureBox
+    Friend WithEvents pBox14 As PictureBox
+    Friend WithEvents pBox23 As PictureBox
+    Friend WithEvents pBox16 As PictureBox
+    Friend WithEvents pBox26 As PictureBox
+    Friend WithEvents pBox21 As PictureBox
+    Friend WithEvents pBox8 As PictureBox
+    Friend WithEvents pBox32 As PictureBox
+    Friend WithEvents pBox30 As PictureBox
+    Friend WithEvents pBox15 As PictureBox
+    Friend WithEvents pBox36 As PictureBox
+    Friend WithEvents pBox34 As PictureBox
+    Friend WithEvents pBox12 As PictureBox
+    Friend WithEvents pBox10 As PictureBox
+    Friend WithEvents pBox5 As PictureBox
+    Friend WithEvents pBox3 As PictureBox
+    Friend WithEvents pBox6 As PictureBox
+    Friend WithEvents pBox1 As PictureBox
+    Friend WithEvents pBox13 As PictureBox
+    Friend WithEvents pBox39 As PictureBox
+    Friend WithEvents pBox17 As PictureBox
+    Friend WithEvents pBox46 As PictureBox
+    Friend WithEvents pBox20 As PictureBox
+    Friend WithEvents pBox48 As PictureBox
+    Friend WithEvents pBox22 As PictureBox
+    Friend WithEvents pBox18 As PictureBox
+    Friend WithEvents pBox29 As PictureBox
+End Class

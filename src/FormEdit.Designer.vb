@@ -1,0 +1,54 @@
+Partial Class FormEdit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents MarkBox15 As PictureBox
+    Friend WithEvents KindBox15 As Button
+    Friend WithEvents MarkBox14 As PictureBox
+    Friend WithEvents KindBox14 As Button
+    Friend WithEvents KindBox6 As Button
+    Friend WithEvents KindBox3 As Button
+    Friend WithEvents MarkBox1 As PictureBox
+    Friend WithEvents KindBox2 As Button
+    Friend WithEvents KindBox5 As Button
+    Friend WithEvents KindBox1 As Button
+    Friend WithEvents MarkBox13 As PictureBox
+    Friend WithEvents KindBox7 As Button
+    Friend WithEvents MarkBox12 As PictureBox
+    Friend WithEvents KindBox4 As Button
+    Friend WithEvents MarkBox11 As PictureBox
+    Friend WithEvents MarkBox10 As PictureBox
+    Friend WithEvents KindBox13 As Button
+    Friend WithEvents MarkBox9 As PictureBox
+    Friend WithEvents KindBox12 As Button
+    Friend WithEvents MarkBox8 As PictureBox
+    Friend WithEvents KindBox11 As Button
+    Friend WithEvents MarkBox7 As PictureBox
+    Friend WithEvents KindBox10 As Button
+    Friend WithEvents MarkBox6 As PictureBox
+    Friend WithEvents KindBox9 As Button
+    Friend WithEvents MarkBox5 As PictureBox
+    Friend WithEvents KindBox8 As Button
+    Friend WithEvents MarkBox4 As PictureBox
+    Friend WithEvents MarkBox3 As PictureBox
+    Friend WithEvents MarkBox2 As PictureBox
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents pbEditBar15 As PictureBox
+    Friend WithEvents EditBox2 As PictureBox
+    Friend WithEvents pbEditBar14 As PictureBox
+    Friend WithEvents ShowBox12 As PictureBox
+    Friend WithEvents pbEditBar13 As PictureBox
+    Friend WithEvents ShowBox13 As PictureBox
+    Friend WithEvents pbEditBar12 As PictureBox
+    Friend WithEvents ShowBox11 As PictureBox
+    Friend WithEvents pbEditBar11 As PictureBox
+    Friend WithEvents ShowBox14 As PictureBox
+    Friend WithEvents pbEditBar10 As PictureBox
+    Friend WithEvents ShowBox2 As PictureBox
+    Friend WithEvents pbEditBar9 As PictureBox
+    Friend WithEvents ShowBox15 As PictureBox
+    Friend WithEvents pbEditBar8 As PictureBox
+    Friend WithEvents ShowBox10 As PictureBox
+    Friend WithEvents pbEditBar7 As PictureBox
+    Friend WithEvents EditBox3 As PictureBox
+End Class
