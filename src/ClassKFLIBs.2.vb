@@ -21,7 +21,7 @@ Partial Public Class ClassKFLIBs
 #Region "GRAPHIC系プロシジャー"
     Private Function getTextImgVertical(ByVal str As String, ByVal iColor As Integer, ByVal fntSize As Integer) As Bitmap
         '指定色要求
-        Dim bg = db.myColorRGB(iColor)
+        Dim bg = mycolorRGB(iColor)
         Dim vFmt As StringFormat = New StringFormat(StringFormatFlags.DirectionVertical)
 
         Dim fnt = New Font("ＭＳ ゴシック", fntSize)
@@ -57,7 +57,7 @@ Partial Public Class ClassKFLIBs
 
     Private Function getTextImgHorizontal(ByVal str As String, ByVal iColor As Integer, ByVal fntSize As Integer) As Bitmap
         '指定色要求
-        Dim bg = db.myColorRGB(iColor)
+        Dim bg = mycolorRGB(iColor)
         Dim fnt = New Font("ＭＳ ゴシック", fntSize)
         Dim fntBrush As System.Drawing.Brush = New SolidBrush(CType(bg, Color))
 
@@ -88,7 +88,7 @@ Partial Public Class ClassKFLIBs
 
     Private Function getTexSpeedImg(ByVal str As String, ByVal iColor As Integer, ByVal fntSize As Integer) As Bitmap
         '指定色要求
-        Dim bg = db.myColorRGB(iColor)
+        Dim bg = mycolorRGB(iColor)
         Dim fntBrush As System.Drawing.Brush = New SolidBrush(CType(bg, Color))
         Dim fnt = New Font("ＭＳ ゴシック", fntSize)
         Dim tpImg As Bitmap = My.Resources.sp10   '速度記号イメージ

@@ -7,7 +7,7 @@ Partial Public Class ClassKFLIBs
     ''' top to bottom, and returns it cut to the height actually used.
     ''' </summary>
     Private Function shaku8_HAROTU_rhythm_new(strRM As String, editOto As Integer, myColor As Integer) As Bitmap
-        Dim c1 = db.myColorRGB(1)
+        Dim c1 = mycolorRGB(1)
 
         Dim img30 = db.Shaku8Img("mark29") '古典
         Dim img31 = db.Shaku8Img("mark30")
@@ -97,7 +97,7 @@ Partial Public Class ClassKFLIBs
     ''' note order.
     ''' </summary>
     Private Function myKanOtu(old0 As Integer, new0 As Integer) As String
-        Dim kan = db.getKanOtu(old0, new0).Split(",")
+        Dim kan = getKanOtu(old0, new0).Split(",")
         newLastSound = kan(0)
         previousSound = newLastSound
         Return kan(1)

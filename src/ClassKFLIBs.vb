@@ -16,8 +16,8 @@ Partial Public Class ClassKFLIBs
     ''' <summary>
     ''' Fixed page size in pixels, scaled by paperFac; with paperFac at 1.0 the page is 688 x 982.
     ''' </summary>
-    Dim wPaper As Integer = 688 * paperFac 'A4paper 210mm X297mm  (210/25.4*72, 297/25.4*72)  1Ҳ=25.4mm
-    Dim hPaper As Integer = 982 * paperFac
+    Public wPaper As Integer = 688 * paperFac 'A4paper 210mm X297mm  (210/25.4*72, 297/25.4*72)  1Ҳ=25.4mm
+    Public hPaper As Integer = 982 * paperFac
 
     Dim maxRow As Integer = 100
     Dim maxFugou As Integer = 15
@@ -45,7 +45,7 @@ Partial Public Class ClassKFLIBs
     Dim shaku00 = "0:1:0$0:0:0:1%0"
     Dim tieInitLength = 20
 
-    Dim barXYWH() As String
+    Public barXYWH() As String
     Public wColumn As Integer
     Public hRow As Integer
     Public hColumn As Integer

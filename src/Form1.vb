@@ -115,8 +115,8 @@ Public Class Form1
             MyFileName = System.IO.Path.GetFileNameWithoutExtension(ofd.FileName)
             ' A score is a pair of files with the same base name in the same folder: the .png page
             ' image and the .s8 text lines. Opening reads both, and saving writes both.
-            MyFileNameImg = MyPathName & "\" & MyFileName & ".png"
-            MyFileNameTxt = MyPathName & "\" & MyFileName & ".s8"
+            MyFileNameImg = IO.Path.Combine(MyPathName, MyFileName & ".png")
+            MyFileNameTxt = IO.Path.Combine(MyPathName, MyFileName & ".s8")
             readImg(MyFileNameImg)
             SongData = readSongTxt(MyFileNameTxt)
 
@@ -167,8 +167,8 @@ Public Class Form1
             '家フォルダと名前
             MyPathName = System.IO.Path.GetDirectoryName(sfd.FileName)
             MyFileName = System.IO.Path.GetFileNameWithoutExtension(sfd.FileName)
-            MyFileNameImg = MyPathName & "\" & MyFileName & ".png"
-            MyFileNameTxt = MyPathName & "\" & MyFileName & ".s8"
+            MyFileNameImg = IO.Path.Combine(MyPathName, MyFileName & ".png")
+            MyFileNameTxt = IO.Path.Combine(MyPathName, MyFileName & ".s8")
             saveImg(MyFileNameImg)
             saveSongTxt(MyFileNameTxt)
             System.Windows.Forms.MessageBox.Show(MyFileName & ", が保存されました")
@@ -194,6 +194,9 @@ Public Class Form1
         End Using
         imgALLGakufu = B_rewrite
         b_org.Dispose()
+    End Sub
+    Private Sub saveImg(ByVal fName As String)
+        imgALLGakufu.Save(fName, Imaging.ImageFormat.Png)
     End Sub
     Private Sub saveSongTxt(ByVal fName As String)
         Dim strw As New System.IO.StreamWriter(fName)
@@ -312,8 +315,8 @@ Public Class Form1
             If chkSectionArray(i) <> 0 Then
                 kfLib.setSectionData(i)
                 kfLib.editRmSectionData()
+                Dim imgSection = kfLib.getSectionImg(i, dType)
                 Dim str = kfLib.getSectionData()
-                Dim imgSection = kfLib.getSectionImg(SectionID, dType)
                 SongData = kfLib.renewGakufuData(SongData, i, str)
                 imgALLGakufu = kfLib.getGakufuBitmap(imgALLGakufu, imgSection, i)
             End If

@@ -218,7 +218,7 @@ Public Class FormLayout
         ' The palette index is taken from the control name. For example, "pbColor12" split on "r"
         ' gives "12". Renaming these controls, or adding another r, breaks this.
         item = sender.name.Split("r")(1)
-        picColor = db.myColorRGB(item)
+        picColor = kfLib.mycolorRGB(item)
         ' The palette index is stored, not the Color, and it matches the numbering used by
         ' setColorBtn.
         kfLib.music(iPosition - 1).color = item
@@ -423,18 +423,18 @@ Public Class FormLayout
     End Sub
 
     Private Sub setColorBtn()
-        pbColor1.BackColor = db.myColorRGB(1)
-        pbColor2.BackColor = db.myColorRGB(2)
-        pbColor3.BackColor = db.myColorRGB(3)
-        pbColor4.BackColor = db.myColorRGB(4)
-        pbColor5.BackColor = db.myColorRGB(5)
-        pbColor6.BackColor = db.myColorRGB(6)
-        pbColor7.BackColor = db.myColorRGB(7)
-        pbColor8.BackColor = db.myColorRGB(8)
-        pbColor9.BackColor = db.myColorRGB(9)
-        pbColor10.BackColor = db.myColorRGB(10)
-        pbColor11.BackColor = db.myColorRGB(11)
-        pbColor12.BackColor = db.myColorRGB(12)
+        pbColor1.BackColor = kfLib.mycolorRGB(1)
+        pbColor2.BackColor = kfLib.mycolorRGB(2)
+        pbColor3.BackColor = kfLib.mycolorRGB(3)
+        pbColor4.BackColor = kfLib.mycolorRGB(4)
+        pbColor5.BackColor = kfLib.mycolorRGB(5)
+        pbColor6.BackColor = kfLib.mycolorRGB(6)
+        pbColor7.BackColor = kfLib.mycolorRGB(7)
+        pbColor8.BackColor = kfLib.mycolorRGB(8)
+        pbColor9.BackColor = kfLib.mycolorRGB(9)
+        pbColor10.BackColor = kfLib.mycolorRGB(10)
+        pbColor11.BackColor = kfLib.mycolorRGB(11)
+        pbColor12.BackColor = kfLib.mycolorRGB(12)
 
     End Sub
 

@@ -56,13 +56,13 @@ Public Class FormPrint
 
     Private Sub RadioButtonLine3_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonLine3.CheckedChanged
         If RadioButtonLine3.Checked = True Then
-            LineWidth = 2
+            LineWidth = 3
         End If
     End Sub
 
     Private Sub RadioButtonLine4_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonLine4.CheckedChanged
         If RadioButtonLine4.Checked = True Then
-            LineWidth = 3
+            LineWidth = 4
         End If
     End Sub
 
@@ -118,7 +118,7 @@ Public Class FormPrint
             Dim myPath
             ' The chosen extension is dropped and "shaku8" is appended directly, so "song.jpg" is
             ' saved as "songshaku8.jpg".
-            myPath = myDir & "\" & myFileName & "shaku8"
+            myPath = IO.Path.Combine(myDir, myFileName & "shaku8")
 
             saveImgJpg(myPath, btmp)
 
@@ -134,6 +134,17 @@ Public Class FormPrint
         btmp.Dispose()
     End Sub
 
+
+    ''' <summary>
+    ''' The print image with lines 1A (kind 1) or 1B (kind 2) in the chosen width.
+    ''' </summary>
+    Private Function drawLine1(kind As Integer) As Bitmap
+        Return kfLib.drawLineType(SongImg, If(kind = 1, "1A", "1B"), LineWidth, nColumn)
+    End Function
+
+    Private Function drawLine2(kind As Integer) As Bitmap
+        Return kfLib.drawLineType(SongImg, If(kind = 1, "2A", "2B"), LineWidth, nColumn)
+    End Function
 
     Private Function showPictureBox(img0 As Bitmap) As Bitmap
 
