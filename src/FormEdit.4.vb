@@ -16,6 +16,7 @@ Partial Public Class FormEdit
         ' Only this assignment passes the toggle on to myPiano. Changing OtoKenbanLine anywhere
         ' else without it leaves myPiano with the old value.
         myPiano.gosenOtoKenbanLine = OtoKenbanLine
+        myPiano.setGosenFig(kfLib.shaku8key)
     End Sub
 
     ''' <summary>
