@@ -23,7 +23,7 @@ Public Class JobTests
     ''' The score without the empty entries that a redrawn bar writes after its symbols.
     ''' </summary>
     Private Function Meaning(data() As String) As String()
-        Return data.Select(Function(s) s.Replace(";0:0:0:1%0", "")).ToArray()
+        Return data.Select(Function(s) Text.RegularExpressions.Regex.Replace(s, ";[^;]*%0(?=;|$)", "")).ToArray()
     End Function
 
     ''' <summary>
@@ -189,6 +189,71 @@ Public Class JobTests
         Dim f = StartMain()
         f.ToolStripMenuItemFinish.PerformClick()
         Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub J9_EditTheSelectedBar()
+        Dim f = StartMain()
+        Dim original = Meaning(SongData(f))
+        Answering(Sub(d)
+                      Dim e = CType(d, FormEdit)
+                      CallPrivate(e, "EditBox_Click", e.EditBox1, EventArgs.Empty)
+                      e.KindBox15.PerformClick()
+                      CallPrivate(e, "MarkBox_Click", e.MarkBox1, EventArgs.Empty)
+                      e.btnCancel.PerformClick()
+                  End Sub)
+        f.MenuEdit.PerformClick()
+        Assert.Equal(original, Meaning(SongData(f)))
+
+        Dim before = f.PictureBoxGakufu.Image
+        Dim inserted, steps As New List(Of String)
+        Dim staffOn As Image = Nothing, staffOff As Image = Nothing
+        Dim seen = Answering(
+            Sub(d)
+                Dim e = CType(d, FormEdit)
+                Dim music = Function() CType(GetField(e, "kfLib"), ClassKFLIBs).music.Take(4).Select(Function(m) m.gakufu).ToList()
+                Dim click = Sub(handler As String, box As Control) CallPrivate(e, handler, box, EventArgs.Empty)
+                click("EditBox_Click", e.EditBox2)
+                e.KindBox3.PerformClick()
+                click("MarkBox_Click", e.MarkBox1)
+                For Each key In {e.pBox20, e.pBox22, e.pBox50}
+                    click("Piano_Click", key)
+                    steps.Add(GetField(e, "EditOtoID"))
+                Next
+                For Each y In {150, 50}
+                    Cursor.Position = e.ShowBox2.PointToScreen(New Point(10, y))
+                    click("ShowBox_Click", e.ShowBox2)
+                    steps.Add(GetField(e, "EditOtoID"))
+                Next
+                click("EditBox_Click", e.EditBox3)
+                e.KindBox13.PerformClick()
+                click("MarkBox_Click", e.MarkBox1)
+                click("EditBox_Click", e.EditBox1)
+                e.KindBox15.PerformClick()
+                click("MarkBox_Click", e.MarkBox1)
+                inserted.AddRange(music())
+                click("MarkBox_Click", e.MarkBox2)
+                e.ComboBoxKey.SelectedIndex = 8
+                staffOn = e.pbGosenFig.Image
+                e.BtnOtoKenban.PerformClick()
+                staffOff = e.pbGosenFig.Image
+                e.btnSave.PerformClick()
+            End Sub,
+            Sub(d)
+                AllControls(d).OfType(Of TextBox).First().Text = "ab$c%"
+                Press("OK")(d)
+            End Sub,
+            Press("OK"))
+        f.MenuEdit.PerformClick()
+        Assert.Equal({"2", "3", "1", "2", "1"}, steps.Select(Function(s) CStr(s)))
+        Assert.Contains("文字($, %, ?, #, @, ;)は使用できません", seen(2))
+        Assert.Equal({"403", "9?13:15", "19?8:10:50", "601@abc"}, inserted)
+        Dim bar = Meaning(SongData(f))(20).Split("$")(1).Split(";").Select(Function(x) x.Split("%")(1))
+        Assert.Equal({"9?13:15", "19?8:10:50", "601@abc"}, bar)
+        Assert.Equal("1", SongData(f)(2))
+        Assert.False(Same(staffOn, staffOff))
+        Assert.False(Same(before, f.PictureBoxGakufu.Image))
+        f.Close()
     End Sub
 
     <Fact>
