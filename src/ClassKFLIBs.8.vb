@@ -190,8 +190,7 @@ Partial Public Class ClassKFLIBs
     Private Sub musicDel(ByVal ip As Integer)
         '音楽データの削除
         Dim udb_t = music.GetUpperBound(0)
-        ' Entries after ip move down one place. Clamping copies the last entry onto itself, so
-        ' after deletion it appears twice.
+        ' Entries after ip move down one place, and the last slot is left empty.
         For i As Integer = ip To udb_t
             Dim j = i + 1
             If j > udb_t Then
@@ -203,6 +202,7 @@ Partial Public Class ClassKFLIBs
             Me.music(i).color = Me.music(j).color
             Me.music(i).gakufu = Me.music(j).gakufu
         Next
+        Me.music(udb_t).gakufu = "0"
     End Sub
 
 End Class
