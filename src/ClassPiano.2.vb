@@ -94,8 +94,8 @@ Partial Public Class ClassPiano
         Dim BaseName() As String = NameStr(0).Split(":"c)
         Dim ImgName = NameStr(1)
 
-        ' A copy, so the recolouring below does not change the image ClassDataBase gives.
-        Dim ImgOriginal As Bitmap = New Bitmap(db.Shaku8Img(ImgName))
+        ' ClassDataBase gives a new Bitmap on every call, so it can be recoloured in place.
+        Dim ImgOriginal As Bitmap = db.Shaku8Img(ImgName)
         Dim fore = colorKan
         If BaseName(1) = "OM" Then
             'カイメイ
