@@ -119,7 +119,7 @@ Partial Public Class ClassKFLIBs
 
         Using grp = Graphics.FromImage(drawImg)
             grp.FillRectangle(Brushes.White, 0, 0, drawImg.Width, drawImg.Height)
-            grp.DrawImage(gakufuImg, BX0, BY0, gakufuImg.Width, gakufuImg.Height)
+            grp.DrawImage(gakufuImg, 0, 0, gakufuImg.Width, gakufuImg.Height)
             grp.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
 
             Dim str As String = "[ " + page + " ]"

@@ -110,6 +110,10 @@ Public Class Form1
         'ダイアログを表示する
         If ofd.ShowDialog() = DialogResult.OK Then
             'OKボタンが押されたとき
+            If Not IO.File.Exists(IO.Path.ChangeExtension(ofd.FileName, ".png")) Then
+                MessageBox.Show("指定されたファイルが見つかりません。")
+                Exit Sub
+            End If
             '名前
             MyPathName = System.IO.Path.GetDirectoryName(ofd.FileName)
             MyFileName = System.IO.Path.GetFileNameWithoutExtension(ofd.FileName)

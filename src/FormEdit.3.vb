@@ -266,7 +266,7 @@ Partial Public Class FormEdit
 
         Dim cnt = CInt(sender.name.Split("x")(1))
 
-        If EditBoxID = EditBoxID Then
+        If cnt = EditBoxID Then
 
             ' Cursor.Position is in screen coordinates, so it is converted to the clicked box's
             ' own coordinates.

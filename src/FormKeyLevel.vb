@@ -110,7 +110,7 @@ Public Class FormKeyLevel
         Dim effect = True
         Dim img = kfLib.drawBarLine(imgGakufu0, barNo, oto, effect)
         Me.PictureBoxKey.Image = showPictureBox(img)
-
+        newGakufuImg = imgGakufu0
 
     End Sub
 

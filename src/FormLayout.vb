@@ -20,7 +20,7 @@ Public Class FormLayout
         Me.MinimizeBox = False
         newStart()
         LabelSectionID.Text = SectionID
-        LabelSpace.Text = 0
+        LabelSpace.Text = kfLib.setSoundSpace(0)
         RadioBtnMedium.Checked = True
         setColorBtn()
     End Sub

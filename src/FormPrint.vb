@@ -94,7 +94,8 @@ Public Class FormPrint
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        saveMySongImg(imgPrint)
+        ' saveImgJpg disposes what it saves, so it gets a copy and imgPrint stays for the next save.
+        saveMySongImg(New Bitmap(imgPrint))
 
 
     End Sub

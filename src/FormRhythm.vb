@@ -572,7 +572,9 @@ Public Class FormRhythm
                 rmEditNumber = rmNH
                 rmEditFrm = rmFrmH
         End Select
-
+        If rmEdidOtoX > rmEditNumber Then
+            rmEdidOtoX = rmEditNumber
+        End If
 
         Call setImg()
 

@@ -146,6 +146,13 @@ Public Class JobTests
         Assert.Equal(saved, SongData(g))
         Assert.Equal(New Size(688, 982), CType(GetField(g, "imgALLGakufu"), Bitmap).Size)
         Assert.Equal("ファイル名:song", g.Text)
+
+        IO.File.Move(IO.Path.Combine(dir, "song.s8"), IO.Path.Combine(dir, "alone.s8"))
+        Dim seen = Answering(Press("Open", IO.Path.Combine(dir, "alone.s8")), Press("OK"))
+        g.ToolStripMenuItemOpen.PerformClick()
+        Assert.Contains("指定されたファイルが見つかりません。", seen(1))
+        Assert.Equal("ファイル名:song", g.Text)
+        Assert.Equal(IO.Path.Combine(dir, "song.s8"), GetField(g, "MyFileNameTxt"))
         g.Close()
     End Sub
 
@@ -164,14 +171,16 @@ Public Class JobTests
                       p.btn1A.PerformClick()
                       a4 = CType(GetField(p, "imgPrint"), Bitmap).Clone()
                       p.btnSave.PerformClick()
+                      p.btnSave.PerformClick()
                       p.btnCancel.PerformClick()
-                  End Sub, Press("Save", IO.Path.Combine(dir, "page.jpg")))
+                  End Sub, Press("Save", IO.Path.Combine(dir, "page.jpg")), Press("Save", IO.Path.Combine(dir, "again.jpg")))
         f.ToolStripMenuPrint.PerformClick()
         Assert.False(Same(a1, b1))
         Assert.False(Same(a1, a2))
         Assert.False(Same(a1, a4))
         Assert.DoesNotContain(Pixels(a1), Function(p) p = Color.Red.ToArgb())
         Assert.True(IO.File.Exists(IO.Path.Combine(dir, "pageshaku8.jpg")))
+        Assert.True(IO.File.Exists(IO.Path.Combine(dir, "againshaku8.jpg")))
         f.Close()
     End Sub
 
@@ -345,6 +354,7 @@ Public Class JobTests
     Public Sub J13_TransposeOkCancelRevert()
         Dim f = StartMain()
         Dim original = Meaning(SongData(f))
+        Dim page = GetField(f, "imgALLGakufu")
         For Each finish In {"cancel", "revert"}
             Answering(Sub(d)
                           Dim k = CType(d, FormKeyLevel)
@@ -359,6 +369,7 @@ Public Class JobTests
                       End Sub)
             f.SettingSongKey.PerformClick()
             Assert.Equal(original, Meaning(SongData(f)))
+            Assert.Same(page, GetField(f, "imgALLGakufu"))
         Next
 
         Answering(Sub(d)
