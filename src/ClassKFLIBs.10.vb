@@ -85,6 +85,7 @@ Partial Public Class ClassKFLIBs
                 If barLineType.EndsWith("A") Then g.DrawLine(pen, x, y + h, x + w, y + h)
             Next
         End Using
+        pen.Dispose()
         Return img1
     End Function
 

@@ -48,6 +48,7 @@ Partial Public Class ClassKFLIBs
             fntW = sz.Width
             fntH = sz.Height
         End Using
+        fnt.Dispose() : fntBrush.Dispose() : vFmt.Dispose()
         ' The text is measured as if horizontal but drawn vertically, so the axes swap: the
         ' measured height is passed as the first size and 1.2 times the measured width as the
         ' second. A 40x16 measurement gives 16 and 48.
@@ -81,6 +82,7 @@ Partial Public Class ClassKFLIBs
             fntW = sz.Width
             fntH = sz.Height
         End Using
+        fnt.Dispose() : fntBrush.Dispose()
         ' The bitmap is two columns wide so the text is drawn in full, but the cut keeps wColumn
         ' for the width and the measured text height for the height.
         Return NewCutImage(bmp, 0, 0, fntWidth, fntH)
@@ -113,6 +115,7 @@ Partial Public Class ClassKFLIBs
             fntW = sz.Width
             fntH = sz.Height
         End Using
+        fnt.Dispose() : fntBrush.Dispose()
         Return NewCutImage(bmp, 0, 0, fntWidth, fntH)
     End Function
     Public Function getSectionData() As String

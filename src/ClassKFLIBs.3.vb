@@ -74,6 +74,7 @@ Partial Public Class ClassKFLIBs
 
 
                 th += img11.Height
+                img1.Dispose() : img11.Dispose()
             Next
 
             ' A "z" anywhere in the group draws one slash across the middle of the whole column;
@@ -84,13 +85,17 @@ Partial Public Class ClassKFLIBs
                 Dim linePen = New Pen(Color.Black, 2)
                 Dim midY = CSng(th) / 2
                 g.DrawLine(linePen, CInt(x1 - 2), CInt(midY - 4), CInt(x2 + 3), CInt(midY + 4))
+                linePen.Dispose()
 
             End If
         End Using
+        p1.Dispose() : img30.Dispose() : img31.Dispose()
 
         Dim kakunin = th
-        ' Cropping to th drops the blank area below the last sound.
-        Return NewCutImage(img, 0, 0, wColumn, kakunin)
+        ' Cropping to th drops the blank area below the last sound; the uncut column is released.
+        Dim cut = NewCutImage(img, 0, 0, wColumn, kakunin)
+        If cut IsNot img Then img.Dispose()
+        Return cut
     End Function
     ''' <summary>
     ''' getKanOtu returns "last,mark"; the first part becomes previousSound, so calls must follow
@@ -213,6 +218,7 @@ Partial Public Class ClassKFLIBs
             g.DrawBezier(p1s, p0, p1, p2, p3)
 
         End Using
+        p1s.Dispose()
         Return img
 
 

@@ -108,6 +108,8 @@ Partial Public Class ClassKFLIBs
         End With
         End Using
 myOUT:
+        pen.Dispose()
+        If img IsNot img0 Then img.Dispose()
         getRmFrm = img3
     End Function
 

@@ -352,6 +352,7 @@ Partial Public Class ClassKFLIBs
             g.FillRectangle(Brushes.White, x, y, w, h)
             g.DrawImage(b2, x, y, b2.Width, b2.Height)
         End Using
+        If b2 IsNot img2 Then b2.Dispose()
 
         Return b1
 

@@ -198,6 +198,7 @@ Partial Public Class ClassKFLIBs
 
 
         End Using
+        verticalFormat.Dispose() : pfont.Dispose() : pfont2.Dispose() : pfont3.Dispose()
 
         Return drawImg
 
@@ -223,6 +224,7 @@ Partial Public Class ClassKFLIBs
             Using grp1 = Graphics.FromImage(img)
                 grp1.DrawRectangle(redPen, BX0, BY0, BW0, BH0)
             End Using
+            redPen.Dispose()
 
         End With
         Return img

@@ -40,6 +40,7 @@ Partial Public Class ClassKFLIBs
                 End If
             Next
         End Using
+        rectPen.Dispose()
         Return gakufuImgRect
     End Function
 

@@ -58,6 +58,7 @@ Partial Public Class ClassKFLIBs
             End If
 
         End Using
+        p.Dispose()
 
         Return img
     End Function

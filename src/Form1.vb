@@ -96,6 +96,9 @@ Public Class Form1
         Using g As Graphics = Graphics.FromImage(newB)
             g.DrawImage(img0, 0, 0, PictureBoxGakufu.Width, PictureBoxGakufu.Height)
         End Using
+        ' img0 is the bar-line copy made for this display, and the shown copy is replaced next.
+        img0.Dispose()
+        If PictureBoxGakufu.Image IsNot Nothing Then PictureBoxGakufu.Image.Dispose()
         Return newB
     End Function
     Private Sub ToolStripMenuItemOpen_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemOpen.Click

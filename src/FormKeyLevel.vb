@@ -84,6 +84,8 @@ Public Class FormKeyLevel
         Using g = Graphics.FromImage(canvas)
             g.DrawImage(img0, 0, 0, wPb2, hPb2)
         End Using
+        img0.Dispose()
+        If PictureBoxKey.Image IsNot Nothing Then PictureBoxKey.Image.Dispose()
 
         Return canvas
 

@@ -99,6 +99,7 @@ Public Class FormLayout
         grph.DrawLine(pen, 3, dY, ws, dY)
 
         grph.Dispose()
+        pen.Dispose()
         PictureBoxScale.Image = bmp
 
     End Sub
@@ -136,6 +137,7 @@ Public Class FormLayout
             grph.DrawImage(imgBar, 0, 0, imgBar.Width, imgBar.Height)
             grph.DrawRectangle(pen, x, y, w, h)
         End Using
+        pen.Dispose() : imgBar.Dispose()
         Return imgWork
 
     End Function
@@ -170,6 +172,8 @@ Public Class FormLayout
             'PictureBoxに表示する
             grph.DrawImage(img0, 0, 0, w, h)
         End Using
+        img0.Dispose()
+        If PictureBoxImgSection.Image IsNot Nothing Then PictureBoxImgSection.Image.Dispose()
         Return imgWork '完成品を戻す
 
     End Function

@@ -119,6 +119,8 @@ Public Class FormMusic
         Using g = Graphics.FromImage(img)
             g.DrawImage(img0, 0, 0, w, height1)
         End Using
+        img0.Dispose()
+        If PicturBoxMusic.Image IsNot Nothing Then PicturBoxMusic.Image.Dispose()
 
         Return img
     End Function

@@ -124,6 +124,7 @@ Public Class FormPrint
             saveImgJpg(myPath, btmp)
 
         End If
+        sfDlg.Dispose()
 
     End Sub
     Private Sub saveImgJpg(fName As String, btmp As Bitmap)
@@ -140,10 +141,12 @@ Public Class FormPrint
     ''' The print image with lines 1A (kind 1) or 1B (kind 2) in the chosen width.
     ''' </summary>
     Private Function drawLine1(kind As Integer) As Bitmap
+        If imgPrint IsNot Nothing Then imgPrint.Dispose()
         Return kfLib.drawLineType(SongImg, If(kind = 1, "1A", "1B"), LineWidth, nColumn)
     End Function
 
     Private Function drawLine2(kind As Integer) As Bitmap
+        If imgPrint IsNot Nothing Then imgPrint.Dispose()
         Return kfLib.drawLineType(SongImg, If(kind = 1, "2A", "2B"), LineWidth, nColumn)
     End Function
 
@@ -165,6 +168,7 @@ Public Class FormPrint
         Using g = Graphics.FromImage(newImg)
             g.DrawImage(img0, 0, 0, nW, nH)
         End Using
+        If pBoxPrint.Image IsNot Nothing Then pBoxPrint.Image.Dispose()
         Return newImg
 
     End Function

@@ -389,6 +389,7 @@ Public Class FormRhythm
 
         Dim neImg = myGakufuImg(newRenpuFugou, newFrm, newX)
 
+        If pBoxNewRm.Image IsNot Nothing Then pBoxNewRm.Image.Dispose()
         pBoxNewRm.Image = neImg
         rmNumber.Text = rmEditNumber
 
@@ -455,6 +456,7 @@ Public Class FormRhythm
             Next i
 
         End Using
+        pen1.Dispose() : penRed.Dispose()
 
         Dim hGakufuN = pointY
 

@@ -214,7 +214,7 @@ Public Class JobTests
         f.MenuEdit.PerformClick()
         Assert.Equal(original, Meaning(SongData(f)))
 
-        Dim before = f.PictureBoxGakufu.Image
+        Dim before = CType(f.PictureBoxGakufu.Image.Clone(), Image)
         Dim inserted, steps As New List(Of String)
         Dim staffOn As Image = Nothing, staffOff As Image = Nothing
         Dim seen = Answering(
@@ -269,7 +269,7 @@ Public Class JobTests
     Public Sub J10_LayoutMovesLengthensAndColours()
         Dim f = StartMain()
         SetBar(f, 1, "0:1:0$0:0:0:1%9?13:15;60:0:0:1%501#20")
-        Dim before = f.PictureBoxGakufu.Image
+        Dim before = CType(f.PictureBoxGakufu.Image.Clone(), Image)
         Answering(Sub(d)
                       Dim l = CType(d, FormLayout)
                       l.move_down.PerformClick()
@@ -402,7 +402,7 @@ Public Class JobTests
         Dim shown As New List(Of Image)
         For Each item In {f.Line1A, f.Line1B, f.Line2A, f.Line2B}
             item.PerformClick()
-            shown.Add(f.PictureBoxGakufu.Image)
+            shown.Add(CType(f.PictureBoxGakufu.Image.Clone(), Image))
         Next
         Assert.Equal("2B", GetField(f, "LineType"))
         For i As Integer = 1 To 3
