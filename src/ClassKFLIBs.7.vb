@@ -103,7 +103,7 @@ Partial Public Class ClassKFLIBs
 
     Public Function writePageTitle(gakufuImg As Bitmap) As Bitmap
 
-        ' Each barXYWH entry is "X:Y:W:H". Bar 0 anchors every placement below.
+        ' Each barXYWH entry is "X:Y:W:H". Bar 0 anchors the texts placed below.
         Dim XY0() As String = barXYWH(0).Split(":")
         Dim BX0 As Integer = XY0(0)
         Dim BY0 As Integer = XY0(1)
