@@ -47,6 +47,7 @@ Partial Public Class ClassKFLIBs
                         x = wColumn - imgs(i).Width
                     End If
                     g.DrawImage(imgs(i), x, music(i).y, imgs(i).Width, imgs(i).Height)
+                    imgs(i).Dispose()
                 End If
             Next
         End Using

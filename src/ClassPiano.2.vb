@@ -54,11 +54,14 @@ Partial Public Class ClassPiano
                 Dim y = CSng(y0 - (d - 9) * dy)
                 g.FillEllipse(colorDoremi, CSng(x - 1.5 * dy), CSng(y - dy), CSng(3 * dy), CSng(2 * dy))
                 If KenbanColor(iKenbanRed) Then
-                    g.DrawString("#", New Font("Arial", CSng(2 * dy)), colorDoremi, CSng(x - 5 * dy), CSng(y - 1.8 * dy))
+                    Using f As New Font("Arial", CSng(2 * dy))
+                        g.DrawString("#", f, colorDoremi, CSng(x - 5 * dy), CSng(y - 1.8 * dy))
+                    End Using
                 End If
             End If
         End Using
 
+        If pb.Image IsNot Nothing Then pb.Image.Dispose()
         pb.Image = Bitmap1
     End Sub
 
@@ -121,6 +124,7 @@ Partial Public Class ClassPiano
                 g.FillEllipse(colorKey, CInt((W - r) / 2), H - r - 3, r, r)
             End If
         End Using
+        ImgChanged.Dispose()
 
         Return Bitmap1
     End Function

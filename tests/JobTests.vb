@@ -243,7 +243,7 @@ Public Class JobTests
                 inserted.AddRange(music())
                 click("MarkBox_Click", e.MarkBox2)
                 e.ComboBoxKey.SelectedIndex = 8
-                staffOn = e.pbGosenFig.Image
+                staffOn = CType(e.pbGosenFig.Image.Clone(), Image)
                 e.BtnOtoKenban.PerformClick()
                 staffOff = e.pbGosenFig.Image
                 e.btnSave.PerformClick()
