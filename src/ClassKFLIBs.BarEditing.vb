@@ -121,8 +121,7 @@ Partial Public Class ClassKFLIBs
                             Dim f620B = fugou.indexof("620B")
 
                             If f601H >= 0 Or f602V >= 0 Or f603V >= 0 Or f620B >= 0 Then
-                                Dim stext = ""
-                                stext = Me.getCheckInputText
+                                Dim stext = Me.getCheckInputText
 
                                 ' An empty result, which is also what a cancelled InputBox
                                 ' returns, leaves the entry unchanged.
@@ -146,9 +145,7 @@ Partial Public Class ClassKFLIBs
         ' These characters are removed so the text cannot break the separators ("?", "#", "@")
         ' used inside gakufu strings.
         Dim cad() = {"$", "%", "?", "#", "@", ";"}
-        Dim stext = "コメント"
-
-        stext = InputBox("横文字列は4文字まで！ 縦文字列も短く！", "コメント・数値などの入力")
+        Dim stext = InputBox("横文字列は4文字まで！ 縦文字列も短く！", "コメント・数値などの入力")
         Dim fuseiIKoumon = False
 
         For i As Integer = 0 To cad.GetUpperBound(0)
@@ -168,7 +165,7 @@ Partial Public Class ClassKFLIBs
     ''' is lost. The freed slot gets zero size, color "1" and newFugou.
     ''' </summary>
     Private Sub musicInsert(ByVal ip As Integer, ByVal newFugou As String)
-        Dim udb_t = CInt(music.GetUpperBound(0))
+        Dim udb_t = music.GetUpperBound(0)
         For i As Integer = udb_t To ip Step -1
             Dim j = i - 1
             ' With ip = 0, clamping makes entry 0 copy itself before it is overwritten.
@@ -181,9 +178,9 @@ Partial Public Class ClassKFLIBs
             Me.music(i).color = Me.music(j).color
             Me.music(i).gakufu = Me.music(j).gakufu
         Next
-        Me.music(ip).y = CInt("0")
-        Me.music(ip).w = CInt("0")
-        Me.music(ip).h = CInt("0")
+        Me.music(ip).y = 0
+        Me.music(ip).w = 0
+        Me.music(ip).h = 0
         Me.music(ip).color = "1"
         Me.music(ip).gakufu = newFugou
     End Sub

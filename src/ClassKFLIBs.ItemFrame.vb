@@ -6,7 +6,6 @@ Partial Public Class ClassKFLIBs
     Public Function getItemFrm(ByVal myWidth As Integer, ByVal img0 As Bitmap, ByVal iMark As Integer) As Bitmap
         Dim ArtPtn As String = db.FugouName(iMark)
 
-        Dim b As Bitmap = img0
         Dim w As Double = img0.Width
         Dim h As Double = img0.Height
 
@@ -145,7 +144,7 @@ Partial Public Class ClassKFLIBs
             ' Fill first, because a new bitmap starts transparent.
             g.FillRectangle(Brushes.White, 0, 0, newImg.Width, newImg.Height)
             ' Drawn at its own size; whatever falls outside the strip is clipped.
-            g.DrawImage(b, myX, myY, b.Width, b.Height)
+            g.DrawImage(img0, myX, myY, img0.Width, img0.Height)
         End Using
 
         getItemFrm = newImg

@@ -331,7 +331,6 @@ Partial Public Class ClassKFLIBs
     ''' Draws into img1 and returns it. ijp indexes the slots built by calcXYWH.
     ''' </summary>
     Function getGakufuBitmap(img1 As Bitmap, img2 As Bitmap, ijp As Integer) As Bitmap
-        Dim b1 = img1
         Dim b2 = img2
 
         Dim ss = barXYWH(ijp).Split(":")
@@ -348,13 +347,13 @@ Partial Public Class ClassKFLIBs
             b2 = ChangeSizeImg(b2, fac2, fac)
         End If
 
-        Using g = Graphics.FromImage(b1)
+        Using g = Graphics.FromImage(img1)
             g.FillRectangle(Brushes.White, x, y, w, h)
             g.DrawImage(b2, x, y, b2.Width, b2.Height)
         End Using
         If b2 IsNot img2 Then b2.Dispose()
 
-        Return b1
+        Return img1
 
 
     End Function

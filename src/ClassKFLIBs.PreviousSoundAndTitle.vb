@@ -82,7 +82,7 @@ Partial Public Class ClassKFLIBs
                 ' part before '$'.
                 Dim set2 = set1.split("$")
                 Dim set3 = set2(0).split(":")
-                barSet1(i) = set3(0).ToString()
+                barSet1(i) = set3(0)
 
             Else
                 barSet1(i) = ""
@@ -97,7 +97,7 @@ Partial Public Class ClassKFLIBs
 
     Public Function getOtoSpace(barG As String) As String
         ' Throws unless there is a ':' before the first '$'.
-        Return CStr(barG.Split("$")(0).split(":")(1))
+        Return barG.Split("$")(0).split(":")(1)
     End Function
 
 
@@ -125,8 +125,8 @@ Partial Public Class ClassKFLIBs
             Dim str As String = "[ " + page + " ]"
 
             Dim s1 = System.Windows.Forms.TextRenderer.MeasureText(grp, str, pfont2)
-            Dim h1 As Object = s1.Height
-            Dim w1 As Object = s1.Width
+            Dim h1 = s1.Height
+            Dim w1 = s1.Width
 
             ' Right-aligns the text to bar 0's right edge. For example, BX0=40, BW0=600, w1=50
             ' give X=590.
@@ -134,14 +134,13 @@ Partial Public Class ClassKFLIBs
             Dim Y As Integer = BY0 - h1 - 2
 
             grp.DrawString(str, pfont2, Brushes.Black, X, Y)
-            '-------------------------------ここまで追加してみた。
 
             Dim str2 As String = "Shaku8"
 
 
             Dim s2 = System.Windows.Forms.TextRenderer.MeasureText(grp, str2, pfont3)
-            Dim h2 As Object = s2.Height
-            Dim w2 As Object = s2.Width
+            Dim h2 = s2.Height
+            Dim w2 = s2.Width
 
             X = BX0 + BW0 - w2
             Y = BY0 + hColumn - h2 - 2
@@ -211,8 +210,6 @@ Partial Public Class ClassKFLIBs
 
         Dim XY0() As String = barXYWH(ijp).Split(":")
 
-        With img
-
             ' Insets the outline 5px on each side. "100:50:200:80" draws the rectangle
             ' 105,55,190,70, directly on img.
             Dim BX0 As Integer = CInt(XY0(0)) + Isize
@@ -226,7 +223,6 @@ Partial Public Class ClassKFLIBs
             End Using
             redPen.Dispose()
 
-        End With
         Return img
 
     End Function

@@ -6,9 +6,7 @@ Partial Public Class ClassKFLIBs
     ''' Draws one column from strRM in the form "number?sound:sound:...", stacking each sound image
     ''' top to bottom, and returns it cut to the height actually used.
     ''' </summary>
-    Private Function shaku8_HAROTU_rhythm_new(strRM As String, editOto As Integer, myColor As Integer) As Bitmap
-        Dim c1 = mycolorRGB(1)
-
+    Private Function shaku8_HAROTU_rhythm(strRM As String, editOto As Integer, myColor As Integer) As Bitmap
         Dim img30 = db.Shaku8Img("mark29") '古典
         Dim img31 = db.Shaku8Img("mark30")
 
@@ -19,7 +17,6 @@ Partial Public Class ClassKFLIBs
         Dim rm1 = formatRM(fugo0).Split(",")
 
         Dim img = New Bitmap(wColumn, hColumn)
-        Dim p1 = New Pen(Color.Black, 1)
         Dim kixNo = 0
         Dim th = 0
         Using g = Graphics.FromImage(img)
@@ -89,11 +86,10 @@ Partial Public Class ClassKFLIBs
 
             End If
         End Using
-        p1.Dispose() : img30.Dispose() : img31.Dispose()
+        img30.Dispose() : img31.Dispose()
 
-        Dim kakunin = th
         ' Cropping to th drops the blank area below the last sound; the uncut column is released.
-        Dim cut = NewCutImage(img, 0, 0, wColumn, kakunin)
+        Dim cut = NewCutImage(img, 0, 0, wColumn, th)
         If cut IsNot img Then img.Dispose()
         Return cut
     End Function
@@ -184,14 +180,12 @@ Partial Public Class ClassKFLIBs
             Dim oto_num = CInt(sound0(i))
             Dim img1 = db.getS8SoundImg(oto_num)
             Dim w1 = img1.Width
-            Dim h1 = img1.Height
             If w1 > cx Then
                 cx = CSng(w1)
             End If
         Next
 
         ' Draws onto img0 itself, so the caller's bitmap is changed.
-        Dim img = img0
         Dim startY = CSng(img0.Height)
         Dim endY = startY
 
@@ -213,13 +207,13 @@ Partial Public Class ClassKFLIBs
 
         Dim p1s = New Pen(Color.Black, 1) '曲線の色
 
-        Using g = Graphics.FromImage(img)
+        Using g = Graphics.FromImage(img0)
 
             g.DrawBezier(p1s, p0, p1, p2, p3)
 
         End Using
         p1s.Dispose()
-        Return img
+        Return img0
 
 
     End Function

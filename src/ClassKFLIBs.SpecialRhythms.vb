@@ -1,5 +1,4 @@
 Partial Public Class ClassKFLIBs
-    Inherits Object
 
 
 #Region "private"
@@ -21,13 +20,6 @@ Partial Public Class ClassKFLIBs
         Dim gakufu As String ' head%data
     End Structure
 #End Region
-
-#Region "public function"
-
-#End Region
-
-
-#Region "未記入"
 
 #Region "連譜部分編集"
 
@@ -120,7 +112,6 @@ Partial Public Class ClassKFLIBs
     End Function
     Public Function renewSongData(ByVal allSong() As String) As Array
         ' Arrays are reference types, so rows rebuilt here also change the caller's allSong.
-        Dim newsg As Object = allSong
         Dim sTmp As String
         'すべての音符情報に対し、進捗音符文字列を取得
         Dim mNList As Object = get_mNList(allSong)
@@ -129,49 +120,40 @@ Partial Public Class ClassKFLIBs
         Dim j As Integer
         For j = 1 To maxRow - 1
             ' Note rows start after the maxProperty meta fields plus one. Row 0 is never rebuilt.
-            Dim j2 As Object = j + maxProperty + 1
-            sTmp = CType(newsg(j2), String)
+            Dim j2 = j + maxProperty + 1
+            sTmp = allSong(j2)
             'リズムモード用のとき、%マークのところから取得
 
             Dim sNewNums As Object = False
-            If CType(rmUsedSectionList(j), Object) <> 0 Then sNewNums = True
+            If rmUsedSectionList(j) <> 0 Then sNewNums = True
 
             Dim str As Object = ""
-            If CType(sNewNums, Boolean) = True Then
+            If sNewNums = True Then
                 ' 過不足がわりでt:s:f
                 Dim sNumTmp As Object = ""
                 sNumTmp = editOtoNumber(sTmp, mNList)
                 ' An empty result leaves the row unchanged.
                 If sNumTmp <> "" Then
                     str = str + sNumTmp
-                    newsg(j2) = str
+                    allSong(j2) = str
                 End If
             End If
         Next
-        Return newsg
+        Return allSong
     End Function
     Private Function get_mNList(ByVal allSong() As String) As Array
         ' Fields 11 to 18 hold comma lists whose counts set how many notes each rhythm unit gets.
         ' The returned order must match the unit offsets in whichRM: 53 and 61 use the first
         ' count, 60 and 68 the last. An empty field still counts as 1.
-        Dim tPlus As Object = allSong(11).Split(",")
-        Dim tui As Object = allSong(12).Split(",")
-        Dim rk As Object = allSong(13).Split(",")
-        Dim sb As Object = allSong(14).Split(",")
-        Dim oBoin As Object = allSong(15).Split(",")
-        Dim oShi As Object = allSong(16).Split(",")
-        Dim tR As Object = allSong(17).Split(",")
-        Dim sRM() As String = allSong(18).Split(",")
-
-        Dim nC As Integer = tPlus.Length
-        Dim nS As Integer = tui.Length
-        Dim nDraw As Integer = rk.Length
-        Dim nPatch As Integer = sb.Length
-        Dim nOBoin As Integer = oBoin.Length
-        Dim nOShi As Integer = oShi.Length
-        Dim nTHosei As Integer = tR.Length
-        Dim nRM As Integer = sRM.Length
-        Return New Integer() {nC, nS, nDraw, nPatch, nOBoin, nOShi, nTHosei, nRM}
+        Dim nA As Integer = allSong(11).Split(",").Length
+        Dim nB As Integer = allSong(12).Split(",").Length
+        Dim nC As Integer = allSong(13).Split(",").Length
+        Dim nD As Integer = allSong(14).Split(",").Length
+        Dim nE As Integer = allSong(15).Split(",").Length
+        Dim nF As Integer = allSong(16).Split(",").Length
+        Dim nG As Integer = allSong(17).Split(",").Length
+        Dim nH As Integer = allSong(18).Split(",").Length
+        Return New Integer() {nA, nB, nC, nD, nE, nF, nG, nH}
     End Function
     Public Function get_rmUsedSectionList(ByVal allSong() As String) As Array
 
@@ -293,14 +275,6 @@ Partial Public Class ClassKFLIBs
         Return CStr(sTmp)
     End Function
 
-
-
-#End Region
-
-#End Region
-
-
-#Region "不要(TMとして移動した)"
 
 
 #End Region

@@ -5,19 +5,6 @@ Imports System.Drawing.Drawing2D
 
 Partial Public Class ClassKFLIBs
 
-#Region "// F1（form1)のpublic変数"
-#End Region
-
-#Region "外部から設定される変数"
-#End Region
-
-#Region "Module_getBarSound()関数の内部変数"
-#End Region
-
-#Region "// 基本制御変数"
-
-#End Region
-
 #Region "GRAPHIC系プロシジャー"
     Private Function getTextImgVertical(ByVal str As String, ByVal iColor As Integer, ByVal fntSize As Integer) As Bitmap
         '指定色要求
@@ -88,7 +75,7 @@ Partial Public Class ClassKFLIBs
         Return NewCutImage(bmp, 0, 0, fntWidth, fntH)
     End Function
 
-    Private Function getTexSpeedImg(ByVal str As String, ByVal iColor As Integer, ByVal fntSize As Integer) As Bitmap
+    Private Function getTextSpeedImg(ByVal str As String, ByVal iColor As Integer, ByVal fntSize As Integer) As Bitmap
         '指定色要求
         Dim bg = mycolorRGB(iColor)
         Dim fntBrush As System.Drawing.Brush = New SolidBrush(CType(bg, Color))
@@ -131,7 +118,7 @@ Partial Public Class ClassKFLIBs
                 outTEXT = ";"
             End If
         Next
-        getSectionData = CStr(sectionData)
+        getSectionData = sectionData
     End Function
     Public Function renewGakufuData(x() As String, id As Integer, newStr As String) As Array
         '区切り記号までが１属性
@@ -172,7 +159,6 @@ Partial Public Class ClassKFLIBs
     Private Sub setEditShowBox(ByVal fugouX As Integer, ByVal otoX As Integer)
         Dim fx = (fugouX - 1)
         Dim tx = (otoX - 1)
-        Dim pbx_EDITSHOW = F1.ShowBox1
         For i As Integer = 0 To music.GetUpperBound(0)
             Dim gakufu0 = music(i).gakufu
             Dim shaku8Img As Bitmap
@@ -186,7 +172,7 @@ Partial Public Class ClassKFLIBs
                         hantei = 2
                     End If
                     shaku8Img = getShaku8FugouImg(gakufu0, tx, hantei)  '外部から編集中のsound位置を変数で取得している
-                    F1.EditShowBox(i + 1).Image = shaku8Img
+                    editForm.EditShowBox(i + 1).Image = shaku8Img
                     ' These sizes are written back so that getSectionData saves them.
                     music(i).y = 0
                     music(i).w = shaku8Img.Width
@@ -195,7 +181,7 @@ Partial Public Class ClassKFLIBs
                     If gakufu0 <> "" Then
                         hantei = 0
                         shaku8Img = getShaku8FugouImg(gakufu0, tx, hantei)  '外部から編集中のsound位置を変数で取得している
-                        F1.EditShowBox(i + 1).Image = shaku8Img
+                        editForm.EditShowBox(i + 1).Image = shaku8Img
                         music(i).y = 0
                         music(i).w = shaku8Img.Width
                         music(i).h = shaku8Img.Height
@@ -204,7 +190,7 @@ Partial Public Class ClassKFLIBs
 
             Else
                 ' Boxes are 1-based; an empty entry clears its box.
-                F1.EditShowBox(i + 1).Image = Nothing
+                editForm.EditShowBox(i + 1).Image = Nothing
             End If
 
         Next
@@ -232,7 +218,7 @@ Partial Public Class ClassKFLIBs
             If tx <> "" Then
                 ' CInt throws if that text is not numeric.
                 Dim fugouNo = CInt(tx)
-                Dim pbx_EditName = F1.EditBox(i + 1)
+                Dim pbx_EditName = editForm.EditBox(i + 1)
                 Dim fugouName = db.FugouName(fugouNo)
                 Dim fugou = db.FugouBitmap(fugouName)
                 pbx_EditName.Image = fugou
@@ -249,14 +235,13 @@ Partial Public Class ClassKFLIBs
         Dim fugou As Bitmap = New Bitmap(10, 10)
         'fugou      searchOtoX12      カンマはてなセパレータTEXT   
         If fugou0.IndexOf("?") >= 0 Then
-            fugou = shaku8_HAROTU_rhythm_new(fugou0, otoXX, colorXX)
+            fugou = shaku8_HAROTU_rhythm(fugou0, otoXX, colorXX)
             fugou = drawRenpuLine(fugou, fugou0)
         ElseIf fugou0.IndexOf("#") >= 0 Then 'return "#T3:4C3C3050"
 
             fugou = getTieLineImg(fugou0)
         ElseIf fugou0.IndexOf("@") >= 0 Then '前後の文字列はすべてPlainText
-            Dim index = 1
-            fugou = getTextImgNew(fugou0, index)       'TEXTデータをアルファベットイメージに
+            fugou = getTextImg(fugou0, 1)       'TEXTデータをアルファベットイメージに
         Else
             'fugou0 = 数値
             If fugou0 <> "" Then fugou = getMarkImg(fugou0)
@@ -267,8 +252,6 @@ Partial Public Class ClassKFLIBs
 
     End Function
     Private Function getMarkImg(ByVal gFugou As String) As Bitmap
-        '修正点 通常表示化  プレーン画像を取得後文字列を付加する技法によるものを
-        '書き換えました。
         Dim fugouNo As Integer = CInt(gFugou)
         Dim name = db.FugouName(fugouNo)
         Dim fugou = db.Shaku8Img(name)

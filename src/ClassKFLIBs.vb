@@ -1,9 +1,8 @@
 Partial Public Class ClassKFLIBs
     ''' <summary>
-    ''' Only the shown code sets nothing here, so F1 must be assigned by the caller before any
-    ''' member uses it.
+    ''' The bar editor whose boxes this class fills; FormEdit assigns it before any member uses it.
     ''' </summary>
-    Public F1 As FormEdit
+    Public editForm As FormEdit
     Dim db As New ClassDataBase
 
     Dim delFacX = 0.055
@@ -104,8 +103,6 @@ Partial Public Class ClassKFLIBs
         songData(16) = "a1,a2"
         songData(17) = "a1,a2"
         songData(18) = "a1,a2"
-
-        maxProperty = 18
 
         Dim tempText(10) As String
         tempText(0) = "0:0:0:1%9?13:15"
@@ -262,7 +259,6 @@ Partial Public Class ClassKFLIBs
     ''' </summary>
     Public Function nMaxGakufu() As Integer
         Dim maxSection = 0
-        Const maxFugou As Integer = 15
 
         Dim gakufu As String
 
@@ -285,8 +281,7 @@ Partial Public Class ClassKFLIBs
         Return maxSection
     End Function
 
-    Public Sub setSectionData(id0 As Integer)    'id0 for section index from 0
-        Dim id = id0
+    Public Sub setSectionData(id As Integer)    'id for section index from 0
         ' An empty row returns early and leaves music and the spacing values from the previous
         ' section as they were.
         If allGakufu(id) = "" Then Exit Sub
@@ -371,10 +366,8 @@ Partial Public Class ClassKFLIBs
     ''' <summary>
     ''' gFugou is "index@text"; the text kinds read the part after "@".
     ''' </summary>
-    Private Function getTextImgNew(gFugou As String, iColor As Integer) As Bitmap
-        Dim w As Integer = 9
+    Private Function getTextImg(gFugou As String, iColor As Integer) As Bitmap
         Dim h As Integer = 10
-        Dim indexInternal As Integer = 11
         Dim data0 = gFugou.Split("@")
         Dim fugouIndex As Integer = data0(0)
 
@@ -392,7 +385,7 @@ Partial Public Class ClassKFLIBs
                 If txt = "" Then txt = "コメントH"
                 internal = getTextImgHorizontal(txt, iColor, h)
 
-                getTextImgNew = internal
+                getTextImg = internal
                 Exit Function
 
             ElseIf fugouName.Indexof("V") >= 0 Then  'comment  V
@@ -401,28 +394,28 @@ Partial Public Class ClassKFLIBs
                 If txt = "" Then txt = "コメントV"
                 internal = getTextImgVertical(txt, iColor, h)
 
-                getTextImgNew = internal
+                getTextImg = internal
                 Exit Function
 
             ElseIf fugouName.Indexof("B") >= 0 Then  '速度標語
                 txt = data0(1)
 
                 If txt = "" Then txt = "123"
-                internal = getTexSpeedImg(txt, iColor, h)
+                internal = getTextSpeedImg(txt, iColor, h)
 
-                getTextImgNew = internal
+                getTextImg = internal
                 Exit Function
 
             ElseIf fugouName.Indexof("S") >= 0 Then  'rightsmooth
                 internal = My.Resources.textrightsmooth
                 internal = ChangeSizeImg(internal, 0.7, 0.7)
-                getTextImgNew = internal
+                getTextImg = internal
                 Exit Function
 
             ElseIf fugouName.Indexof("I") >= 0 Then
                 internal = My.Resources.mark105
                 internal = ChangeSizeImg(internal, 0.4, 0.4)
-                getTextImgNew = internal
+                getTextImg = internal
                 Exit Function
 
             End If
@@ -460,7 +453,7 @@ Partial Public Class ClassKFLIBs
         End Select
 
         internal = getTextImgVertical(txt, iColor, h)
-        getTextImgNew = internal
+        getTextImg = internal
 
     End Function
 End Class

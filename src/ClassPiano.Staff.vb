@@ -2,13 +2,13 @@ Partial Public Class ClassPiano
 
     '五線譜に編集中の音を書き、鳴る鍵盤への線を引く
     ''' <summary>
-    ''' Draws the staff into F1.pbGosenFig. Key 1 is C3, so key 13 is C4 and the bottom line is
+    ''' Draws the staff into editForm.pbGosenFig. Key 1 is C3, so key 13 is C4 and the bottom line is
     ''' E4 (key 17). Each key's x is the centre of its PianoBox, which shares GroupBox5 with
     ''' pbGosenFig. The note is drawn only for keys 1 to 48; iKenbanRed 0 (no sound) or 50 to 70
     ''' (special fingerings) leaves the staff empty.
     ''' </summary>
     Public Sub setGosenFig(shaku8key As Integer)
-        Dim pb = F1.pbGosenFig
+        Dim pb = editForm.pbGosenFig
         Dim W = pb.Width
         Dim H = pb.Height
         Dim Bitmap1 = New Bitmap(W, H)
@@ -78,7 +78,7 @@ Partial Public Class ClassPiano
     ''' The centre of the key's PianoBox in pb's coordinates. Both must have the same container.
     ''' </summary>
     Private Function kenbanX(ikenban As Integer, pb As PictureBox) As Single
-        With F1.PianoBox(ikenban)
+        With editForm.PianoBox(ikenban)
             Return .Left + .Width / 2 - pb.Left
         End With
     End Function

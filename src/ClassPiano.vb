@@ -1,5 +1,5 @@
 Partial Public Class ClassPiano
-    Public F1 As FormEdit
+    Public editForm As FormEdit
     Dim db As New ClassDataBase
     Dim kfLib As New ClassKFLIBs
 
@@ -46,8 +46,8 @@ Partial Public Class ClassPiano
             Dim KeyMark = kKeyMark(i0)
             Dim Kenban8Halfone = kHarotu(i0)
             Dim Kenban8Color = kColor(i0)
-            With F1.PianoBox(i0)
-                .Image = setPianoImg(.Width, .Height, CInt(Kenban8Halfone), CInt(KeyMark), CInt(Kenban8Color))
+            With editForm.PianoBox(i0)
+                .Image = setPianoImg(.Width, .Height, Kenban8Halfone, KeyMark, Kenban8Color)
             End With
         Next
         ' Keys 50 to 70 show fingering symbols only, with no key colour or scale mark. Key 49 is
@@ -55,7 +55,7 @@ Partial Public Class ClassPiano
         Const k As Integer = 50
         For i As Integer = k To 70
             Dim kenbanHalfone = kHarotu(i)
-            With F1.PianoBox(i)
+            With editForm.PianoBox(i)
                 Dim W = .Width
                 Dim H = .Height
                 Dim S8Name = db.Shaku8Name(kenbanHalfone)
@@ -66,7 +66,7 @@ Partial Public Class ClassPiano
     Function kenban48Harotu(shaku8Key As Integer) As System.Array
         Dim res(nKenban) As Integer
         For i As Integer = 0 To res.GetUpperBound(0)
-            res(i) = CInt(0)
+            res(i) = 0
         Next
         '3 8 3 8 3 8 8  '反対'併せ'13 14 16 17 18 20 22
         '23 24 26 27 28 30 32 33 34 36 38 39 40 42 44 45 46 48 50 51 52 54 56 57 58 60
@@ -77,12 +77,12 @@ Partial Public Class ClassPiano
         For i As Integer = 1 To 32
             a += 1
             If a >= 0 And a <= 48 Then
-                res(a) = CInt(i)
+                res(a) = i
             End If
         Next
         ' Keys 50 to 70 hold their own number as their sound ID. Key 49 stays 0.
         For i As Integer = 50 To 70
-            res(i) = CInt(i)
+            res(i) = i
         Next
         Return res
     End Function

@@ -9,8 +9,8 @@ Partial Public Class FormEdit
         Me.Height = 850
         Me.Width = 900
         ' Both helpers get this form before newStart, which calls into them.
-        kfLib.F1 = Me
-        myPiano.F1 = Me
+        kfLib.editForm = Me
+        myPiano.editForm = Me
 
         newStart()
 
@@ -69,9 +69,7 @@ Partial Public Class FormEdit
 
     Public Function resetProperty(ByVal dt() As String) As Array
 
-        Dim kfDt As Array
-        kfDt = kfLib.getSongDataNewProperty(dt)
-        Return kfDt
+        Return kfLib.getSongDataNewProperty(dt)
 
     End Function
 
@@ -181,7 +179,7 @@ Partial Public Class FormEdit
 
     End Sub
 
-    Private Function showMarks(ByVal id As Integer)
+    Private Sub showMarks(ByVal id As Integer)
 
         Dim ListData = db.GetItemList(id)
 
@@ -205,7 +203,7 @@ Partial Public Class FormEdit
 
         End If
 
-    End Function
+    End Sub
 
     Private Function WhitePicBox(ByVal pBox As PictureBox) As Bitmap
 
@@ -331,11 +329,9 @@ Partial Public Class FormEdit
         If sndID <> 0 Then
             ' EditBoxID comes from a box name and starts at 1, while music is indexed from 0.
             Dim setBoxID = EditBoxID - 1
-            Dim setOteiID = EditOtoID
-            Dim setFugou = sndID
 
             Dim w = kfLib.music(setBoxID).gakufu
-            Dim q = kfLib.editGakufuFugou_sound(w, setOteiID, setFugou)
+            Dim q = kfLib.editGakufuFugou_sound(w, EditOtoID, sndID)
             kfLib.music(setBoxID).gakufu = q
 
             ' The row is drawn with the new pitch, then the position advances so consecutive key

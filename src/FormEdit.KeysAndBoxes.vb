@@ -23,7 +23,7 @@ Partial Public Class FormEdit
     ''' Runs when the song key changes. It lays out the piano and staff again with the new key and
     ''' the current flute key, then swaps the key symbol image.
     ''' </summary>
-    Private Sub ComboBoxKey_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBoxKey.SelectedIndexChanged
+    Private Sub ComboBoxKey_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxKey.SelectedIndexChanged
         'KEY
         Dim i As Integer
         'ComboBoxKey change index
