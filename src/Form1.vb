@@ -197,7 +197,6 @@ Public Class Form1
         Using g As Graphics = Graphics.FromImage(B_rewrite)
             g.FillRectangle(Brushes.White, 0, 0, wi, he)
             g.DrawImage(b_org, 0, 0, wi, he)
-            imgALLGakufu = B_rewrite
         End Using
         imgALLGakufu = B_rewrite
         b_org.Dispose()
@@ -439,9 +438,7 @@ Public Class Form1
 
         'マウス位置で小節を選ぶ方式
         Dim position As Point = PictureBoxGakufu.PointToClient(Cursor.Position)
-        Dim pressedBarNNN As Integer
-        pressedBarNNN = WhichBarIDNNN(imgALLGakufu, imgW, imgH, position)
-        Return (pressedBarNNN)
+        Return WhichBarID(imgALLGakufu, imgW, imgH, position)
     End Function
     ''' <summary>
     ''' A bar rectangle in pixels.
@@ -457,50 +454,50 @@ Public Class Form1
     ''' "x:y:w:h" strings in page pixels and are scaled down to the displayed size before
     ''' hit-testing.
     ''' </summary>
-    Public Function WhichBarIDNNN(pImg As Bitmap, pbW As Integer, pbH As Integer, position As Point) As Integer
+    Public Function WhichBarID(pImg As Bitmap, pbW As Integer, pbH As Integer, position As Point) As Integer
         Dim barXYWH = kfLib.get_barXYWH
-        Dim barXYWHNNN(barXYWH.GetUpperBound(0)) As formatXYWH
-        For n As Object = 0 To barXYWH.GetUpperBound(0)
+        Dim barRects(barXYWH.GetUpperBound(0)) As formatXYWH
+        For n As Integer = 0 To barXYWH.GetUpperBound(0)
             Dim buf = barXYWH(n).Split(":")
             ' Each part is parsed as Single and then stored in an Integer field, so fractional
             ' coordinates are rounded.
-            barXYWHNNN(n).x = CType(buf(0), Single)
-            barXYWHNNN(n).y = CType(buf(1), Single)
-            barXYWHNNN(n).w = CType(buf(2), Single)
-            barXYWHNNN(n).h = CType(buf(3), Single)
+            barRects(n).x = CType(buf(0), Single)
+            barRects(n).y = CType(buf(1), Single)
+            barRects(n).w = CType(buf(2), Single)
+            barRects(n).h = CType(buf(3), Single)
         Next
         Dim sx As Double = pbW / pImg.Width
         Dim sy As Double = pbH / pImg.Height
-        Dim barXYWHNNN2(barXYWHNNN.GetUpperBound(0)) As formatXYWH
-        For n As Integer = 0 To barXYWHNNN2.GetUpperBound(0)
-            barXYWHNNN2(n).x = barXYWHNNN(n).x * sy
-            barXYWHNNN2(n).y = barXYWHNNN(n).y * sy
-            barXYWHNNN2(n).w = barXYWHNNN(n).w * sy
-            barXYWHNNN2(n).h = barXYWHNNN(n).h * sy
+        Dim shownRects(barRects.GetUpperBound(0)) As formatXYWH
+        For n As Integer = 0 To shownRects.GetUpperBound(0)
+            shownRects(n).x = barRects(n).x * sy
+            shownRects(n).y = barRects(n).y * sy
+            shownRects(n).w = barRects(n).w * sy
+            shownRects(n).h = barRects(n).h * sy
         Next
 
         Dim x = position.X
         Dim y = position.Y
         '探す
-        Dim outNNN As Integer = 0
+        Dim hitBar As Integer = 0
         ' The click must be strictly inside a rectangle, since points on an edge do not count. If
         ' rectangles overlap, the last match wins.
-        For n As Integer = 0 To barXYWHNNN2.GetUpperBound(0)
-            Dim x1 As Integer = barXYWHNNN2(n).x
-            Dim x2 As Integer = x1 + barXYWHNNN2(n).w
-            Dim y1 As Integer = barXYWHNNN2(n).y
-            Dim y2 As Integer = y1 + barXYWHNNN2(n).h
+        For n As Integer = 0 To shownRects.GetUpperBound(0)
+            Dim x1 As Integer = shownRects(n).x
+            Dim x2 As Integer = x1 + shownRects(n).w
+            Dim y1 As Integer = shownRects(n).y
+            Dim y2 As Integer = y1 + shownRects(n).h
             If x > x1 And x < x2 And y > y1 And y < y2 Then
-                outNNN = n
+                hitBar = n
             End If
         Next
 
         ' Index 0 is never returned. A click that hits no bar, or hits entry 0, selects bar 1, so
         ' SectionID always stays 1 or above.
-        If outNNN < 1 Then
-            outNNN = 1
+        If hitBar < 1 Then
+            hitBar = 1
         End If
-        Return (outNNN)
+        Return hitBar
     End Function
 
 

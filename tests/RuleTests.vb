@@ -184,7 +184,7 @@ Public Class RuleTests
         Dim x = CInt(CSng(s(0))), y = CInt(CSng(s(1)))
         Dim t = bars(0).Split(":")
         Dim page As New Bitmap(688, 982)
-        Dim at = Function(px As Integer, py As Integer) f.WhichBarIDNNN(page, 688, 982, New Point(px, py))
+        Dim at = Function(px As Integer, py As Integer) f.WhichBarID(page, 688, 982, New Point(px, py))
         Assert.Equal(7, at(x + 5, y + 5))
         Assert.Equal(1, at(x, y + 5))
         Assert.Equal(1, at(x + 5, y))
