@@ -350,19 +350,19 @@ Public Class FormLayout
     End Sub
 
     Private Sub btnMinus3_Click(sender As System.Object, e As System.EventArgs) Handles btnMinus3.Click
-        Call MyOperationVer2("")
+        Call MyExpandContract("")
         Call MyShowHaro()
 
     End Sub
 
 
     Private Sub btnPlus3_Click(sender As System.Object, e As System.EventArgs) Handles btnPlus3.Click
-        Call MyOperationVer2("Expand")
+        Call MyExpandContract("Expand")
         Call MyShowHaro()
 
     End Sub
 
-    Private Sub MyOperationVer2(cond As String)
+    Private Sub MyExpandContract(cond As String)
         ' This leaves moveX set to the step speed.
         moveX = movingSpeed
         Dim moveY As Integer = moveX

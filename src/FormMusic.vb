@@ -15,8 +15,7 @@ Public Class FormMusic
     Private Sub FormMusic_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MaximizeBox = False
         MinimizeBox = False
-        Dim init = 0
-        setInit(init)
+        setInit(0)
     End Sub
 
     Public Overloads Function ShowDialog(Owner As IWin32Window, img0 As Bitmap, dt() As String) As DialogResult

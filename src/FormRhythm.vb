@@ -31,7 +31,7 @@ Public Class FormRhythm
         rmEditNumber = rmNA
         rmEditFrm = rmFrmA
         rmEditRenpuFlag = False
-        rmEdidOtoX = 1
+        rmEditOtoX = 1
         cBoxRenpu.Checked = rmEditRenpuFlag
 
         Call setImg()
@@ -90,7 +90,7 @@ Public Class FormRhythm
     ''' </summary>
     Private rmEditNumber = 6
     Private rmEditName = "A"
-    Private rmEdidOtoX = 1
+    Private rmEditOtoX = 1
     Private rmEditRenpuFlag = False
     Private rmEditFrm = New String() {"a1", "a1", "a1", "a1", "a1", "a1", "a1", "a1", "a1", "a1", "a1", "a1"}
 
@@ -110,7 +110,7 @@ Public Class FormRhythm
     ''' Checked rather than sender gives the same name each time, and a repeat with the same name
     ''' only stores and reloads that slot.
     ''' </summary>
-    Private Sub rbtnRmA_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub rbtnRm_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
         Handles rm0a.CheckedChanged,
             rm0b.CheckedChanged, rm0d.CheckedChanged, rm0c.CheckedChanged,
             rm0e.CheckedChanged, rm0f.CheckedChanged,
@@ -196,7 +196,7 @@ Public Class FormRhythm
         End Select
 
         'メモリーの更新
-        rmEditFrm(rmEdidOtoX - 1) = sFrm
+        rmEditFrm(rmEditOtoX - 1) = sFrm
 
         'イメージの更新
         Call setImg()
@@ -204,10 +204,10 @@ Public Class FormRhythm
     End Sub
     Private Sub rmUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rmUp.Click
 
-        rmEdidOtoX -= 1
+        rmEditOtoX -= 1
 
-        If rmEdidOtoX < 1 Then
-            rmEdidOtoX = 1
+        If rmEditOtoX < 1 Then
+            rmEditOtoX = 1
         End If
 
         Call setImg()
@@ -215,13 +215,13 @@ Public Class FormRhythm
     End Sub
 
     ''' <summary>
-    ''' rmEdidOtoX is 1-based and stops at the note count.
+    ''' rmEditOtoX is 1-based and stops at the note count.
     ''' </summary>
     Private Sub rmDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rmDown.Click
-        rmEdidOtoX += 1
+        rmEditOtoX += 1
 
-        If rmEdidOtoX > rmEditNumber Then
-            rmEdidOtoX = rmEditNumber
+        If rmEditOtoX > rmEditNumber Then
+            rmEditOtoX = rmEditNumber
         End If
 
         Call setImg()
@@ -340,31 +340,31 @@ Public Class FormRhythm
     ''' Returns Nothing for an id outside 1 to 7.
     ''' </summary>
     Private Function rmFugouBox(ByVal id As Integer) As System.Windows.Forms.PictureBox
-        Dim str As PictureBox
+        Dim oPb As PictureBox
         Select Case id
             Case 1
-                str = pBoxRmFugou1
+                oPb = pBoxRmFugou1
             Case 2
-                str = pBoxRmFugou2
+                oPb = pBoxRmFugou2
             Case 3
-                str = pBoxRmFugou3
+                oPb = pBoxRmFugou3
             Case 4
-                str = pBoxRmFugou4
+                oPb = pBoxRmFugou4
             Case 5
-                str = pBoxRmFugou5
+                oPb = pBoxRmFugou5
             Case 6
-                str = pBoxRmFugou6
+                oPb = pBoxRmFugou6
             Case 7
-                str = pBoxRmFugou7
+                oPb = pBoxRmFugou7
         End Select
-        Return str
+        Return oPb
     End Function
 
     Private Sub setImg()
 
         Dim newNumber = rmEditNumber
         Dim editFrm = rmEditFrm
-        Dim newX = rmEdidOtoX
+        Dim newX = rmEditOtoX
 
         Dim newFrm = ""
         Dim newFugou = New Integer() {13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24}
@@ -421,8 +421,6 @@ Public Class FormRhythm
         Dim pointX = 1
         Dim pointY = 1
 
-        Dim pen1 = New Pen(Color.Black, 5.5)
-        Dim penRed = New Pen(Color.Red, 1)
 
         Using g = Graphics.FromImage(gakufuImg)
 
@@ -449,23 +447,20 @@ Public Class FormRhythm
                 Dim bmp3 = kfLib.getRmFrm(img2, kanR, otoR, arrFrm(i), varChar)
 
 
-                g.DrawImage(bmp3, 0 + 0, 0 + pointY, bmp3.Width, bmp3.Height)
+                g.DrawImage(bmp3, 0, pointY, bmp3.Width, bmp3.Height)
 
                 pointY = pointY + bmp3.Height
 
             Next i
 
         End Using
-        pen1.Dispose() : penRed.Dispose()
-
-        Dim hGakufuN = pointY
 
         ' Crops to the height actually stacked, since the bitmap starts at the full column height.
         Dim imgCutted = kfLib.NewCutImage(gakufuImg,
                                           0,
                                           0,
                                           wGakufu,
-                                          hGakufuN)
+                                          pointY)
 
         ' Receives the whole string, including the part before "?".
         imgCutted = kfLib.drawRenpuLine(imgCutted, gakufu)
@@ -574,8 +569,8 @@ Public Class FormRhythm
                 rmEditNumber = rmNH
                 rmEditFrm = rmFrmH
         End Select
-        If rmEdidOtoX > rmEditNumber Then
-            rmEdidOtoX = rmEditNumber
+        If rmEditOtoX > rmEditNumber Then
+            rmEditOtoX = rmEditNumber
         End If
 
         Call setImg()
