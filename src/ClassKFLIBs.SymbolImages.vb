@@ -29,7 +29,7 @@ Partial Public Class ClassKFLIBs
             g.FillRectangle(Brushes.White, 0, 0, bmp.Width, bmp.Height)
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             ' This measures the string laid out horizontally, even though it is drawn vertically.
-            Dim sz = TextRenderer.MeasureText(g, str, fnt)    'ここでSIZEを測る   必要ない機能だった！
+            Dim sz = TextRenderer.MeasureText(g, str, fnt)    'ここでSIZEを測る
             '描画位置決定
             g.DrawString(str, fnt, fntBrush, startX, startY, vFmt)
             fntW = sz.Width
@@ -63,7 +63,7 @@ Partial Public Class ClassKFLIBs
             'アンチエイリアスモードを選択。
             g.FillRectangle(Brushes.White, 0, 0, bmp.Width, bmp.Height)
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
-            Dim sz As Size = TextRenderer.MeasureText(g, str, fnt)    'ここでSIZEを測る   必要ない機能だった！
+            Dim sz As Size = TextRenderer.MeasureText(g, str, fnt)    'ここでSIZEを測る
             '描画位置決定
             g.DrawString(str, fnt, fntBrush, startX, startY)
             fntW = sz.Width
@@ -96,7 +96,7 @@ Partial Public Class ClassKFLIBs
             g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
             ' The speed image starts 3 pixels in, and the text is drawn just to its right.
             g.DrawImage(tpImg, imgMARGIN, 0, tpImg.Width, tpImg.Height)
-            Dim sz = TextRenderer.MeasureText(g, str, fnt)    'ここでSIZEを測る   必要ない機能だった！
+            Dim sz = TextRenderer.MeasureText(g, str, fnt)    'ここでSIZEを測る
             '描画位置決定
             g.DrawString(str, fnt, fntBrush, tpImg.Width + imgMARGIN, startX)
             fntW = sz.Width

@@ -53,7 +53,7 @@ Partial Public Class ClassPiano
         ' Keys 50 to 70 show fingering symbols only, with no key colour or scale mark. Key 49 is
         ' not redrawn.
         Const k As Integer = 50
-        For i As Integer = k To 70
+        For i As Integer = k To nKenban
             Dim kenbanHalfone = kHarotu(i)
             With editForm.PianoBox(i)
                 Dim W = .Width
@@ -81,7 +81,7 @@ Partial Public Class ClassPiano
             End If
         Next
         ' Keys 50 to 70 hold their own number as their sound ID. Key 49 stays 0.
-        For i As Integer = 50 To 70
+        For i As Integer = 50 To nKenban
             res(i) = i
         Next
         Return res

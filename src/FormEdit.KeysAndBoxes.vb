@@ -2,8 +2,8 @@ Partial Public Class FormEdit
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Toggles the staff's key lines. The flag starts as Nothing, which tests as False, so the
-    ''' first click turns the lines on. Red means on and white means off.
+    ''' Toggles the staff's key lines. The flag starts True, so the first click turns the lines
+    ''' off. Red means on and white means off.
     ''' </summary>
     Private Sub BtnOtoKenban_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOtoKenban.Click
         If OtoKenbanLine Then
