@@ -210,18 +210,18 @@ Partial Public Class ClassKFLIBs
 
         Dim XY0() As String = barXYWH(ijp).Split(":")
 
-            ' Insets the outline 5px on each side. "100:50:200:80" draws the rectangle
-            ' 105,55,190,70, directly on img.
-            Dim BX0 As Integer = CInt(XY0(0)) + Isize
-            Dim BY0 As Integer = CInt(XY0(1)) + Isize
-            Dim BW0 As Integer = CInt(XY0(2)) - (2 * Isize)
-            Dim BH0 As Integer = CInt(XY0(3)) - (2 * Isize)
-            Dim borderWidth = 1
-            Dim redPen As Pen = New Pen(Color.Red, borderWidth)
-            Using grp1 = Graphics.FromImage(img)
-                grp1.DrawRectangle(redPen, BX0, BY0, BW0, BH0)
-            End Using
-            redPen.Dispose()
+        ' Insets the outline 5px on each side. "100:50:200:80" draws the rectangle
+        ' 105,55,190,70, directly on img.
+        Dim BX0 As Integer = CInt(XY0(0)) + Isize
+        Dim BY0 As Integer = CInt(XY0(1)) + Isize
+        Dim BW0 As Integer = CInt(XY0(2)) - (2 * Isize)
+        Dim BH0 As Integer = CInt(XY0(3)) - (2 * Isize)
+        Dim borderWidth = 1
+        Dim redPen As Pen = New Pen(Color.Red, borderWidth)
+        Using grp1 = Graphics.FromImage(img)
+            grp1.DrawRectangle(redPen, BX0, BY0, BW0, BH0)
+        End Using
+        redPen.Dispose()
 
         Return img
 

@@ -17,7 +17,6 @@ Partial Public Class ClassKFLIBs
         Dim rm1 = formatRM(fugo0).Split(",")
 
         Dim img = New Bitmap(wColumn, hColumn)
-        Dim kixNo = 0
         Dim th = 0
         Using g = Graphics.FromImage(img)
             g.FillRectangle(Brushes.White, 0, 0, img.Width, img.Height)
@@ -185,7 +184,6 @@ Partial Public Class ClassKFLIBs
             End If
         Next
 
-        ' Draws onto img0 itself, so the caller's bitmap is changed.
         Dim startY = CSng(img0.Height)
         Dim endY = startY
 
@@ -207,6 +205,7 @@ Partial Public Class ClassKFLIBs
 
         Dim p1s = New Pen(Color.Black, 1) '曲線の色
 
+        ' Draws onto img0 itself, so the caller's bitmap is changed.
         Using g = Graphics.FromImage(img0)
 
             g.DrawBezier(p1s, p0, p1, p2, p3)
